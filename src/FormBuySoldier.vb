@@ -1,0 +1,50 @@
+Public Class FormBuySoldier
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
+
+    Private Sub FormBuySoldier_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.MsSoldierTableAdapter.Fill(Me.Database1DataSet.MsSoldier)
+        PictureBox1.ImageLocation = basepath + "\img\1.gif"
+        DataGridView1.Select()
+        connect()
+        ' Doubling single quotes keeps a name that contains one inside the SQL string literal.
+        Label2.Text = execGetValue("SELECT Money FROM MsUser WHERE Name LIKE '" + Replace(userlogin, "'", "''") + "'")
+        disconnect()
+    End Sub
+
+    Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
+        Dim index As Integer = DataGridView1.CurrentRow.Index
+        ' Column 0 is KdSoldier, which is also the key for the image lookup.
+        Dim val As String = DataGridView1.Item(0, index).Value.ToString
+        Dim Dict As New Dictionary(Of String, String)
+        Dict("1") = basepath + "\img\1.gif"
+        Dict("2") = basepath + "\img\2.gif"
+        Dict("3") = basepath + "\img\3.gif"
+        Dict("4") = basepath + "\img\4.gif"
+        Dict("5") = basepath + "\img\5.gif"
+        Dict("6") = basepath + "\img\miner.gif"
+        Dict("7") = basepath + "\img\bomb.gif"
+        Dict("8") = basepath + "\img\spy.gif"
+        Dict("9") = basepath + "\img\flag.gif"
+        Dict("blue") = basepath + "\img\blue.gif"
+        Dict("0") = ""
+        Dict("black") = basepath + "\img\black.gif"
+        ' Every KdSoldier value must be one of these keys, because the Dictionary indexer throws
+        ' for a missing key. Key "0" gives an empty location, so no file is loaded.
+        PictureBox1.ImageLocation = Dict(val)
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+
+    End Sub
+
+    Private Sub Buy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buy.Click
+        Dim index As Integer = DataGridView1.CurrentRow.Index
+        Dim val As String = DataGridView1.Item(0, index).Value.ToString
+        Dim fkon As New FormConfirmation
+        ' Set val before Show, so the confirmation form has it when it loads.
+        fkon.val = val
+        fkon.Show()
+    End Sub
+End Class
