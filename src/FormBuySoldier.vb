@@ -11,6 +11,17 @@ Public Class FormBuySoldier
         ' Doubling single quotes keeps a name that contains one inside the SQL string literal.
         Label2.Text = execGetValue("SELECT Money FROM MsUser WHERE Name LIKE '" + Replace(userlogin, "'", "''") + "'")
         disconnect()
+        showSoldierCount()
+    End Sub
+
+    ' Player Information: s1e to s9e show how many of KdSoldier 1 to 9 the player owns.
+    Public Sub showSoldierCount()
+        connect()
+        Dim counts As DataTable = execQueryFillTable("SELECT t.KdSoldier, t.Qty FROM TrSoldierAssignment t JOIN MsUser u ON u.KdPlayer = t.KdPlayer WHERE u.Name LIKE @Name", New SqlParameter("@Name", userlogin))
+        disconnect()
+        For Each row As DataRow In counts.Rows
+            GroupBox2.Controls("s" + row("KdSoldier").ToString + "e").Text = row("Qty").ToString
+        Next
     End Sub
 
     Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
@@ -36,7 +47,19 @@ Public Class FormBuySoldier
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        MsSoldierBindingSource.MoveFirst()
+    End Sub
 
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        MsSoldierBindingSource.MovePrevious()
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        MsSoldierBindingSource.MoveNext()
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        MsSoldierBindingSource.MoveLast()
     End Sub
 
     Private Sub Buy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buy.Click
