@@ -33,5 +33,5 @@ INSERT INTO MsSoldier (Job, Price) VALUES ('Spy', 350);
 INSERT INTO MsSoldier (Job, Price) VALUES ('Flag', 50);
 
 INSERT INTO MsUser (Name, Password, Money) VALUES ('Andi', 'andi', 1000);
-INSERT INTO MsUser (Name, Password, Money) VALUES ('Budi', 'budi', 500);
+INSERT INTO MsUser (Name, Password, Money) VALUES ('Budi', 'budi', 300);
 INSERT INTO MsUser (Name, Password, Money) VALUES ('Citra', 'citra', 1000);
