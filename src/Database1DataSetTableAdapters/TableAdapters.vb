@@ -21,7 +21,7 @@ Namespace Database1DataSetTableAdapters
                 If (Me._adapter Is Nothing) Then
                     Me._adapter = New System.Data.SqlClient.SqlDataAdapter()
                     Me.InitAdapter(Me._adapter)
-                    Me.Connection = Me.Connection
+                    Me.Connection = Me.Connection ' hands the connection to the new commands
                 End If
                 Return Me._adapter
             End Get

@@ -4,14 +4,6 @@ Imports ProyekPemVis.Database1DataSetTableAdapters
 Public Class BuySoldierTests
     Inherits DatabaseTest
 
-    ' Opens the shop's default instance for a player, as Sub Main does.
-    Private Function OpenShop(ByVal player As String) As FormBuySoldier
-        ProyekPemVis.userlogin = player
-        Dim form As FormBuySoldier = ProyekPemVis.My.MyProject.Forms.FormBuySoldier
-        form.Show()
-        Return form
-    End Function
-
     Private Shared Sub ClickCell(ByVal form As FormBuySoldier, ByVal row As Integer)
         form.DataGridView1.CurrentCell = form.DataGridView1(1, row)
         GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.DataGridView1, {New DataGridViewCellEventArgs(1, row)})

@@ -2,14 +2,6 @@
 Public Class ConfirmationTests
     Inherits DatabaseTest
 
-    ' Buying starts from the shop's default instance, opened for a player as Sub Main does.
-    Private Shared Function OpenShop(ByVal player As String) As FormBuySoldier
-        ProyekPemVis.userlogin = player
-        Dim shop As FormBuySoldier = ProyekPemVis.My.MyProject.Forms.FormBuySoldier
-        shop.Show()
-        Return shop
-    End Function
-
     Private Shared Function PickSoldier(ByVal shop As FormBuySoldier, ByVal kdSoldier As Integer) As FormConfirmation
         shop.DataGridView1.CurrentCell = shop.DataGridView1(0, kdSoldier - 1)
         shop.Buy.PerformClick()

@@ -52,6 +52,14 @@ Public MustInherit Class DatabaseTest
         End Using
     End Function
 
+    ' Opens the shop's default instance for a player, as Sub Main does.
+    Protected Shared Function OpenShop(ByVal player As String) As FormBuySoldier
+        ProyekPemVis.userlogin = player
+        Dim shop As FormBuySoldier = ProyekPemVis.My.MyProject.Forms.FormBuySoldier
+        shop.Show()
+        Return shop
+    End Function
+
     Protected Shared Function GridColumn(ByVal grid As DataGridView, ByVal column As String) As String()
         Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(row) Not row.IsNewRow).Select(Function(row) row.Cells(column).Value.ToString()).ToArray()
     End Function
