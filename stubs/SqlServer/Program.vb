@@ -345,7 +345,7 @@ Class Reader
         Return Text([Byte]() * 2)
     End Function
 
-    ' INTN (26) and NVARCHAR (E7, with PLP chunks where its maximum length is FFFF); Nothing is NULL.
+    ' INTN (26, the program's int) and NVARCHAR (E7, with PLP chunks where its maximum length is FFFF); DBNull is NULL.
     Function Value() As Object
         Select Case [Byte]()
             Case &H26
@@ -353,8 +353,7 @@ Class Reader
                 Dim length As Integer = [Byte]()
                 position += length
                 If length = 0 Then Return DBNull.Value
-                If length = 8 Then Return BitConverter.ToInt64(data, position - 8)
-                Return If(length = 4, BitConverter.ToInt32(data, position - 4), If(length = 2, CInt(BitConverter.ToInt16(data, position - 2)), CInt(data(position - 1))))
+                Return BitConverter.ToInt32(data, position - 4)
             Case &HE7
                 Dim maxLength As Integer = UInt16()
                 position += 5
