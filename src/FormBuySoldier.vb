@@ -8,8 +8,7 @@ Public Class FormBuySoldier
         PictureBox1.ImageLocation = basepath + "\img\1.gif"
         DataGridView1.Select()
         connect()
-        ' Doubling single quotes keeps a name that contains one inside the SQL string literal.
-        Label2.Text = execGetValue("SELECT Money FROM MsUser WHERE Name LIKE '" + Replace(userlogin, "'", "''") + "'")
+        Label2.Text = execGetValue("SELECT Money FROM MsUser WHERE Name = @Name", New SqlParameter("@Name", userlogin))
         disconnect()
         showSoldierCount()
     End Sub
@@ -17,7 +16,7 @@ Public Class FormBuySoldier
     ' Player Information: s1e to s9e show how many of KdSoldier 1 to 9 the player owns.
     Public Sub showSoldierCount()
         connect()
-        Dim counts As DataTable = execQueryFillTable("SELECT t.KdSoldier, t.Qty FROM TrSoldierAssignment t JOIN MsUser u ON u.KdPlayer = t.KdPlayer WHERE u.Name LIKE @Name", New SqlParameter("@Name", userlogin))
+        Dim counts As DataTable = execQueryFillTable("SELECT t.KdSoldier, t.Qty FROM TrSoldierAssignment t JOIN MsUser u ON u.KdPlayer = t.KdPlayer WHERE u.Name = @Name", New SqlParameter("@Name", userlogin))
         disconnect()
         For Each row As DataRow In counts.Rows
             GroupBox2.Controls("s" + row("KdSoldier").ToString + "e").Text = row("Qty").ToString

@@ -12,16 +12,16 @@ Public Class FormConfirmation
 
     Private Sub Yes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Yes.Click
         connect()
-        Dim money As Integer = execGetValue("SELECT Money FROM MsUser WHERE Name LIKE @Name", New SqlParameter("@Name", userlogin))
+        Dim money As Integer = execGetValue("SELECT Money FROM MsUser WHERE Name = @Name", New SqlParameter("@Name", userlogin))
         If money < price Then
             disconnect()
             MsgBox("Your money is not enough", MsgBoxStyle.Critical)
             Return
         End If
         ' One batch: pay, then add one to the player's row for this soldier, or make that row with Qty 1.
-        execNonQuery("UPDATE MsUser SET Money = Money - @Price WHERE Name LIKE @Name; " +
-                     "UPDATE TrSoldierAssignment SET Qty = Qty + 1 WHERE KdSoldier = @KdSoldier AND KdPlayer IN (SELECT KdPlayer FROM MsUser WHERE Name LIKE @Name); " +
-                     "INSERT INTO TrSoldierAssignment (KdSoldier, KdPlayer, Qty) SELECT @KdSoldier, KdPlayer, 1 FROM MsUser WHERE Name LIKE @Name " +
+        execNonQuery("UPDATE MsUser SET Money = Money - @Price WHERE Name = @Name; " +
+                     "UPDATE TrSoldierAssignment SET Qty = Qty + 1 WHERE KdSoldier = @KdSoldier AND KdPlayer IN (SELECT KdPlayer FROM MsUser WHERE Name = @Name); " +
+                     "INSERT INTO TrSoldierAssignment (KdSoldier, KdPlayer, Qty) SELECT @KdSoldier, KdPlayer, 1 FROM MsUser WHERE Name = @Name " +
                      "AND NOT EXISTS (SELECT * FROM TrSoldierAssignment WHERE KdSoldier = @KdSoldier AND KdPlayer = MsUser.KdPlayer)",
                      New SqlParameter("@Price", price), New SqlParameter("@Name", userlogin), New SqlParameter("@KdSoldier", CInt(val)))
         disconnect()

@@ -57,6 +57,20 @@ Public Class ConfirmationTests
     End Sub
 
     <Fact>
+    Public Sub BuyingPaysOnlyFromThePlayerWhoseNameHasAnUnderscore()
+        Execute("INSERT INTO MsUser (Name, Password, Money) VALUES ('Dewi21', 'x', 800); " &
+                "INSERT INTO MsUser (Name, Password, Money) VALUES ('Dewi_1', 'x', 500); " &
+                "INSERT INTO TrSoldierAssignment (KdSoldier, KdPlayer, Qty) SELECT 1, KdPlayer, 3 FROM MsUser WHERE Name = 'Dewi21'")
+        Using shop As FormBuySoldier = OpenShop("Dewi_1")
+            PickSoldier(shop, 1).Yes.PerformClick()
+            Assert.Equal(400, Execute("SELECT Money FROM MsUser WHERE Name = 'Dewi_1'"))
+            Assert.Equal(1, Qty("Dewi_1", 1))
+            Assert.Equal(800, Execute("SELECT Money FROM MsUser WHERE Name = 'Dewi21'"))
+            Assert.Equal(3, Qty("Dewi21", 1))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub OpeningShowsThePlayersCountOfEachSoldier()
         Execute("INSERT INTO TrSoldierAssignment (KdSoldier, KdPlayer, Qty) VALUES (1, 3, 2); " &
                 "INSERT INTO TrSoldierAssignment (KdSoldier, KdPlayer, Qty) VALUES (9, 3, 5); " &
